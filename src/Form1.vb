@@ -52,6 +52,7 @@ Partial Public Class Form1
     Friend WithEvents CBG1 As System.Windows.Forms.RadioButton
     Friend WithEvents LL5 As System.Windows.Forms.Label
     Friend WithEvents Label27 As System.Windows.Forms.Label
+    Private regKey As Microsoft.Win32.RegistryKey
 
     ''' <summary>
     ''' Tapping the first swatch writes hue 0. Every swatch Click handler follows the same open,
@@ -454,6 +455,12 @@ Partial Public Class Form1
 
         P15.BackColor = Color.RoyalBlue
 
+
+    End Sub
+
+    Private Sub P15_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles P15.MouseUp
+
+        P15.BackColor = Color.White
 
     End Sub
 
