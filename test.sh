@@ -3,9 +3,10 @@
 # stubs/registry, the stand-in for the device's registry.
 set -e
 cd "$(dirname "$0")"
-if ! dpkg -s mono-devel libmono-system-windows-forms4.0-cil xvfb xauth >/dev/null 2>&1; then
+packages="mono-devel libmono-system-windows-forms4.0-cil xvfb xauth"
+if ! dpkg -s $packages >/dev/null 2>&1; then
   apt-get update
-  DEBIAN_FRONTEND=noninteractive apt-get install -y mono-devel libmono-system-windows-forms4.0-cil xvfb xauth
+  DEBIAN_FRONTEND=noninteractive apt-get install -y $packages
 fi
 dotnet build tests/DeviceApplication1.Tests.vbproj
 registry=$(mktemp -d)
