@@ -464,4 +464,27 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' The links carry the run on past P15, from 386 up by ten. A tap follows the swatches' open,
+    ''' write and close sequence and writes the hue that the tapped link shows.
+    ''' </summary>
+    Private Sub LinkLabel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LinkLabel9.Click, LinkLabel10.Click, LinkLabel11.Click, LinkLabel12.Click, LinkLabel13.Click, LinkLabel14.Click, LinkLabel15.Click, LinkLabel16.Click, LinkLabel17.Click, LinkLabel18.Click, LinkLabel19.Click, LinkLabel20.Click, LinkLabel21.Click, LinkLabel22.Click, LinkLabel23.Click, LinkLabel24.Click, LinkLabel25.Click, LinkLabel26.Click, LinkLabel36.Click, LinkLabel37.Click, LinkLabel38.Click
+
+        regKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Color", True)
+
+        regKey.SetValue("BaseHue", CInt(CType(sender, System.Windows.Forms.LinkLabel).Text))
+
+        regKey.Close()
+
+    End Sub
+
+    ''' <summary>
+    ''' On the device the title-bar X only hides the program, so Exit is its way out.
+    ''' </summary>
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+
+        Me.Close()
+
+    End Sub
+
 End Class
