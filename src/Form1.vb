@@ -1,6 +1,3 @@
-Imports Microsoft.Win32.Registry
-
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
